@@ -14,7 +14,7 @@ Public Class AppTests
         Global.Xunit.Assert.Equal(Position + New Global.System.Drawing.Size(10, 20), Global.My.Settings.WindowPosition)
     End Sub
 
-    Private Sub ChangeAndClose(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+    Private Sub ChangeAndClose(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
         RemoveHandler Global.System.Windows.Forms.Application.Idle, AddressOf ChangeAndClose
         Dim Form As Global.Form1 = Global.System.Windows.Forms.Application.OpenForms("Form1")
         Form.TextBox1.Text &= "x"
